@@ -43,7 +43,7 @@ Partial Class Custom_Widget_Options
         Me.LightGreen = New System.Windows.Forms.PictureBox()
         Me.Purple = New System.Windows.Forms.PictureBox()
         Me.Red = New System.Windows.Forms.PictureBox()
-        Me.Red = New System.Windows.Forms.PictureBox()
+        Me.DarkRed = New System.Windows.Forms.PictureBox()
         Me.LightPurple = New System.Windows.Forms.PictureBox()
         Me.Pink = New System.Windows.Forms.PictureBox()
         Me.LightAqua = New System.Windows.Forms.PictureBox()
@@ -60,7 +60,7 @@ Partial Class Custom_Widget_Options
         CType(Me.LightGreen, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Purple, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Red, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Red, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DarkRed, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LightPurple, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Pink, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LightAqua, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -191,7 +191,7 @@ Partial Class Custom_Widget_Options
         Me.TabPage2.Controls.Add(Me.LightGreen)
         Me.TabPage2.Controls.Add(Me.Purple)
         Me.TabPage2.Controls.Add(Me.Red)
-        Me.TabPage2.Controls.Add(Me.Red)
+        Me.TabPage2.Controls.Add(Me.DarkRed)
         Me.TabPage2.Controls.Add(Me.LightPurple)
         Me.TabPage2.Controls.Add(Me.Pink)
         Me.TabPage2.Controls.Add(Me.LightAqua)
@@ -264,15 +264,15 @@ Partial Class Custom_Widget_Options
         Me.Purple.TabIndex = 90
         Me.Purple.TabStop = False
         '
-        'Red
+        'DarkRed
         '
-        Me.Red.Image = CType(resources.GetObject("Red.Image"), System.Drawing.Image)
-        Me.Red.Location = New System.Drawing.Point(403, 40)
-        Me.Red.Name = "Red"
-        Me.Red.Size = New System.Drawing.Size(68, 77)
-        Me.Red.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.Red.TabIndex = 92
-        Me.Red.TabStop = False
+        Me.DarkRed.Image = CType(resources.GetObject("DarkRed.Image"), System.Drawing.Image)
+        Me.DarkRed.Location = New System.Drawing.Point(403, 40)
+        Me.DarkRed.Name = "DarkRed"
+        Me.DarkRed.Size = New System.Drawing.Size(68, 77)
+        Me.DarkRed.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.DarkRed.TabIndex = 92
+        Me.DarkRed.TabStop = False
         '
         'Red
         '
@@ -379,7 +379,7 @@ Partial Class Custom_Widget_Options
         CType(Me.LightGreen, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Purple, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Red, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Red, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DarkRed, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LightPurple, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Pink, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LightAqua, System.ComponentModel.ISupportInitialize).EndInit()

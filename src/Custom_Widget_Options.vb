@@ -98,7 +98,7 @@ Public Class Custom_Widget_Options
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient2", "Dark Orange")
     End Sub
 
-    Private Sub PictureBox10_Click(sender As Object, e As EventArgs) Handles Red.Click
+    Private Sub PictureBox10_Click(sender As Object, e As EventArgs) Handles DarkRed.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient", "Red")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient2", "Indian Red")
     End Sub

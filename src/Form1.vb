@@ -266,7 +266,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Settings.Show()
+        Themes.Show()
     End Sub
 
     ''' <summary>

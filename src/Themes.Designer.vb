@@ -34,7 +34,7 @@ Partial Class Themes
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.LightPurple = New System.Windows.Forms.PictureBox()
-        Me.Red = New System.Windows.Forms.PictureBox()
+        Me.DarkRed = New System.Windows.Forms.PictureBox()
         Me.LightGreen = New System.Windows.Forms.PictureBox()
         Me.LightAqua = New System.Windows.Forms.PictureBox()
         CType(Me.Blue, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -46,7 +46,7 @@ Partial Class Themes
         CType(Me.Silver, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Pink, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LightPurple, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Red, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DarkRed, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LightGreen, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LightAqua, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -159,15 +159,15 @@ Partial Class Themes
         Me.LightPurple.TabIndex = 0
         Me.LightPurple.TabStop = False
         '
-        'Red
+        'DarkRed
         '
-        Me.Red.Image = CType(resources.GetObject("Red.Image"), System.Drawing.Image)
-        Me.Red.Location = New System.Drawing.Point(399, 22)
-        Me.Red.Name = "Red"
-        Me.Red.Size = New System.Drawing.Size(68, 77)
-        Me.Red.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.Red.TabIndex = 0
-        Me.Red.TabStop = False
+        Me.DarkRed.Image = CType(resources.GetObject("DarkRed.Image"), System.Drawing.Image)
+        Me.DarkRed.Location = New System.Drawing.Point(399, 22)
+        Me.DarkRed.Name = "DarkRed"
+        Me.DarkRed.Size = New System.Drawing.Size(68, 77)
+        Me.DarkRed.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.DarkRed.TabIndex = 0
+        Me.DarkRed.TabStop = False
         '
         'LightGreen
         '
@@ -204,7 +204,7 @@ Partial Class Themes
         Me.Controls.Add(Me.LightPurple)
         Me.Controls.Add(Me.Pink)
         Me.Controls.Add(Me.Orange)
-        Me.Controls.Add(Me.Red)
+        Me.Controls.Add(Me.DarkRed)
         Me.Controls.Add(Me.LightAqua)
         Me.Controls.Add(Me.LightGreen)
         Me.Controls.Add(Me.Green)
@@ -227,7 +227,7 @@ Partial Class Themes
         CType(Me.Silver, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Pink, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LightPurple, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Red, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DarkRed, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LightGreen, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LightAqua, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

@@ -155,7 +155,7 @@ Public Class Themes
         End If
     End Sub
 
-    Private Sub PictureBox10_Click(sender As Object, e As EventArgs) Handles Red.Click
+    Private Sub PictureBox10_Click(sender As Object, e As EventArgs) Handles DarkRed.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient", "Red")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient2", "Indian Red")
     End Sub

@@ -1,0 +1,3 @@
+Public Class AboutForm
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Clipboard_Manager
+    Inherits Form
+End Class

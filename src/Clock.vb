@@ -1,0 +1,3 @@
+Public Class Clock
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Control_Panel
+    Inherits Form
+End Class

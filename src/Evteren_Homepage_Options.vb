@@ -1,0 +1,3 @@
+Public Class Evteren_Homepage_Options
+    Inherits Form
+End Class

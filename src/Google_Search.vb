@@ -1,0 +1,3 @@
+Public Class Google_Search
+    Inherits Form
+End Class

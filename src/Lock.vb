@@ -1,0 +1,3 @@
+Public Class Lock
+    Inherits Form
+End Class

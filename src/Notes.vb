@@ -1,0 +1,3 @@
+Public Class Notes
+    Inherits Form
+End Class

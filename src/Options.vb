@@ -1,0 +1,3 @@
+Public Class Options
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Shutdown_Manager
+    Inherits Form
+End Class

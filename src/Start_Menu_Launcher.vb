@@ -1,0 +1,3 @@
+Public Class Start_Menu_Launcher
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Storage
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class System_Information2
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Webby_Options
+    Inherits Form
+End Class

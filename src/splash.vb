@@ -1,0 +1,3 @@
+Public Class splash
+    Inherits Form
+End Class
