@@ -109,6 +109,9 @@ Public Class Custom_Widget
         Me.BackgroundImage = bmp
         Me.BackgroundImageLayout = ImageLayout.Stretch
         UseGradient = True
+        ' Repaints over the default pair with the CWGradient/CWGradient2 pair saved by
+        ' Custom_Widget_Options, so the widget that its Apply reopens shows the chosen colours.
+        PaintGradient1()
         ' X and Y are kept as two separate values, "CW1 Location" and "CW1 Location2"; a stored
         ' value that is not numeric fails the conversion to Integer.
         Me.Location = New Point(My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).GetValue("CW1 Location", "0"), My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).GetValue("CW1 Location2", "0"))

@@ -163,6 +163,13 @@ Public Class Internet_Explorer2
         ' top-left corner. Software\Evteren must already exist, and a non-numeric value makes CInt
         ' throw.
         Me.Location = New Point(CInt(My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).GetValue("IE Location", "0")), CInt(My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).GetValue("IE Location2", "0")))
+        ' The icon chosen in IE_Options ("IEMetro", "IE8" or "IE9") comes from that window's own
+        ' pictures. With no choice saved, the designer's picture stays.
+        Select Case My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).GetValue("IEIcon", "")
+            Case "IEMetro" : PictureBox1.Image = IE_Options.White.Image
+            Case "IE8" : PictureBox1.Image = IE_Options.IE8.Image
+            Case "IE9" : PictureBox1.Image = IE_Options.IE9.Image
+        End Select
 
     End Sub
 

@@ -22,4 +22,47 @@ Public Class Form1Tests
         Assert.True(Forms.Form1.Visible)
         Assert.False(Forms.Form1.NotifyIcon1.Visible)
     End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheCredits()
+        Forms.Form1.Show()
+        Dim box = AnswerMessageBox(Sub() Forms.Form1.Button1.PerformClick(), "OK")
+        Assert.Equal("About, Credits and some other information", box(0))
+        Assert.Contains("Evteren Beta 4", box(1))
+    End Sub
+
+    <Fact>
+    Public Sub ExitAsksFirstAndNoKeepsTheWindow()
+        Forms.Form1.Show()
+        Dim box = AnswerMessageBox(Sub() Forms.Form1.Close(), "No")
+        Assert.Contains("Do you want to continue?", box(1))
+        Assert.False(Forms.Form1.IsDisposed)
+        Assert.True(Forms.Form1.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub AddedTilesComeBackAtTheNextStart()
+        Dim tiles = {
+            ("Notes1", GetType(Evteren.Notes), "notespic", "notespic1"),
+            ("Lock", GetType(Evteren.Lock), "lockpic", "lockpic1"),
+            ("IE", GetType(Evteren.Internet_Explorer2), "IE", "IE2"),
+            ("User", GetType(Evteren.User), "Userpcit", "User2"),
+            ("CP", GetType(Evteren.Control_Panel), "CP", "CP2"),
+            ("Clock", GetType(Evteren.Clock), "Clockpic", "Clock2"),
+            ("SM", GetType(Evteren.Shutdown_Manager), "SM", "SM2"),
+            ("Webby", GetType(Evteren.WebbyForm), "Webbypic", "Webby2"),
+            ("SysInfo", GetType(Evteren.System_Information2), "Syspic", "syspic2"),
+            ("CM", GetType(Evteren.Clipboard_Manager), "clippic", "clippic2"),
+            ("SML", GetType(Evteren.Start_Menu_Launcher), "SMLpic", "Smlpic2"),
+            ("Custom1", GetType(Evteren.Custom_Widget), "slidepic", "slidepic2")}
+        For Each tile In tiles
+            Key.SetValue(tile.Item1, "Added")
+        Next
+        Forms.Form1.Show()
+        For Each tile In tiles
+            Assert.True(IsOpen(tile.Item2), tile.Item1)
+            Assert.False(Forms.Form1.Controls.Find(tile.Item3, True)(0).Visible, tile.Item3)
+            Assert.True(Forms.Form1.Controls.Find(tile.Item4, True)(0).Visible, tile.Item4)
+        Next
+    End Sub
 End Class

@@ -74,6 +74,27 @@ Public MustInherit Class ProgramTest
         Raise(c, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5 + dx, 5 + dy, 0))
     End Sub
 
+    ''' <summary>
+    ''' Runs an action that opens a message box, presses the box's button with the given text and
+    ''' returns the box's title and text.
+    ''' </summary>
+    Protected Shared Function AnswerMessageBox(action As Action, answer As String) As String()
+        Dim seen As String() = Nothing
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
+                If box Is Nothing Then Return
+                timer.Stop()
+                seen = {box.Text, box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box)}
+                box.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = answer).PerformClick()
+            End Sub
+        timer.Start()
+        action()
+        timer.Dispose()
+        Return seen
+    End Function
+
     ''' <summary>The colours at the top-left and bottom-right corners of a widget's painted background.</summary>
     Protected Shared Function Corners(widget As Form) As Color()
         Dim bmp = DirectCast(widget.BackgroundImage, Bitmap)
