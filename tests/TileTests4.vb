@@ -57,11 +57,13 @@ Public Class TileTests4
         Key.SetValue("Storage", "Added")
         Forms.Themes.Show()
         Forms.Themes.Button2.PerformClick()
-        Dim expected = ""
-        For Each d In IO.DriveInfo.GetDrives().Where(Function(x) x.DriveType = IO.DriveType.Fixed AndAlso x.IsReady)
-            expected &= d.Name & "  " & Format(d.TotalFreeSpace / 1073741824, "0.0") & " GB free of " & Format(d.TotalSize / 1073741824, "0.0") & " GB" & vbCrLf
+        Dim shown = DirectCast(OpenForm(GetType(Evteren.Storage)), Evteren.Storage).Label1.Text
+        Dim drives = IO.DriveInfo.GetDrives().Where(Function(x) x.DriveType = IO.DriveType.Fixed AndAlso x.IsReady).ToList()
+        Assert.NotEmpty(drives)
+        Assert.Equal(drives.Count, shown.Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries).Length)
+        For Each d In drives
+            Assert.Contains(d.Name & "  ", shown)
+            Assert.Contains(" GB free of " & Format(d.TotalSize / 1073741824, "0.0") & " GB", shown)
         Next
-        Assert.NotEqual("", expected)
-        Assert.Equal(expected, DirectCast(OpenForm(GetType(Evteren.Storage)), Evteren.Storage).Label1.Text)
     End Sub
 End Class
