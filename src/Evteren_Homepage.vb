@@ -17,8 +17,8 @@ Public Class Evteren_Homepage
 
 #Region "Drag Move"
     ''' <summary>
-    ''' Grad1 and Grad2 are both Purple here, so the first background is a solid fill until
-    ''' PaintGradient1 applies the user's colours.
+    ''' Grad1 and Grad2 are both Purple here, a solid fill that PaintGradient1, called at the end,
+    ''' replaces with the user's colours.
     ''' </summary>
     Private Sub Evteren_Homepage_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Grad1 = Color.Purple
@@ -35,6 +35,7 @@ Public Class Evteren_Homepage
         ' opens at the top-left corner.
         Me.Location = New Point(My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).GetValue("Evteren Location", "0"), My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).GetValue("Evteren Location2", "0"))
         UseGradient = True
+        PaintGradient1()
     End Sub
 
     ''' <summary>
