@@ -1,3 +1,9 @@
+''' <summary>
+''' About box of the Zuro browser, shown from FormZuro's About picture.
+''' </summary>
 Public Class AboutForm
-    Inherits Form
+
+    Private Sub OK_Click(sender As Object, e As EventArgs) Handles OK.Click
+        Me.Close()
+    End Sub
 End Class
