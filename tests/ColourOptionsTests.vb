@@ -7,7 +7,7 @@ Public Class ColourOptionsTests
         Forms.Form1.Show()
         Click(Forms.Form1.Webbypic)
         Dim before = Forms.WebbyForm
-        before.OptionsToolStripMenuItem.PerformClick()
+        before.LinkLabel10.ContextMenuStrip.Items(0).PerformClick()
         Click(Forms.Webby_Options.Purple)
         Forms.Webby_Options.Apply.PerformClick()
         Dim after = OpenForm(GetType(Evteren.WebbyForm))
@@ -20,7 +20,7 @@ Public Class ColourOptionsTests
     <Fact>
     Public Sub HomepageSwatchAndApplyReopenTheHomepageInThatPair()
         Forms.Evteren_Homepage.Show()
-        Forms.Evteren_Homepage.OptionsToolStripMenuItem.PerformClick()
+        Forms.Evteren_Homepage.ContextMenuStrip.Items(0).PerformClick()
         Click(Forms.Evteren_Homepage_Options.LightGreen)
         Forms.Evteren_Homepage_Options.Apply.PerformClick()
         Dim after = OpenForm(GetType(Evteren.Evteren_Homepage))

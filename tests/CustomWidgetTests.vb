@@ -5,7 +5,7 @@ Public Class CustomWidgetTests
     Private Shared Sub OpenSettings()
         Forms.Form1.Show()
         Click(Forms.Form1.slidepic)
-        Forms.Custom_Widget.SettingsToolStripMenuItem.PerformClick()
+        Forms.Custom_Widget.ContextMenuStrip.Items(0).PerformClick()
     End Sub
 
     <Fact>

@@ -6,7 +6,7 @@ Public Class IETests
     Public Sub AChoiceAndApplyGiveTheReopenedWidgetThatPicture()
         Forms.Form1.Show()
         Click(Forms.Form1.IE)
-        Forms.Internet_Explorer2.OptionsToolStripMenuItem.PerformClick()
+        Forms.Internet_Explorer2.ContextMenuStrip.Items(0).PerformClick()
         Click(Forms.IE_Options.IE9)
         Forms.IE_Options.Button2.PerformClick()
         Assert.Equal("IE9", Key.GetValue("IEIcon"))
