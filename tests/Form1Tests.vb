@@ -65,4 +65,26 @@ Public Class Form1Tests
             Assert.True(Forms.Form1.Controls.Find(tile.Item4, True)(0).Visible, tile.Item4)
         Next
     End Sub
+
+    <Fact>
+    Public Sub ExitYesEndsTheProgram()
+        Dim start As New ProcessStartInfo("mono", """" & New Uri(GetType(ExitHarness).Assembly.CodeBase).LocalPath & """") With {.UseShellExecute = False}
+        ' A registry store of its own, so that what the child saves at its end stays out of this one.
+        start.EnvironmentVariables("HOME") = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
+        Dim child = Process.Start(start)
+        Assert.True(child.WaitForExit(60000))
+        Assert.Equal(0, child.ExitCode)
+    End Sub
 End Class
+
+''' <summary>
+''' Run by ExitYesEndsTheProgram in a process of its own, since a Yes ends the whole process: it
+''' closes the main window, answers Yes, and returns 3 only if the program is still running then.
+''' </summary>
+Public Module ExitHarness
+    Public Function Main() As Integer
+        Evteren.My.MyProject.Forms.Form1.Show()
+        ProgramTest.AnswerMessageBox(Sub() Evteren.My.MyProject.Forms.Form1.Close(), "Yes")
+        Return 3
+    End Function
+End Module

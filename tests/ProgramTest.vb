@@ -78,7 +78,7 @@ Public MustInherit Class ProgramTest
     ''' Runs an action that opens a message box, presses the box's button with the given text and
     ''' returns the box's title and text.
     ''' </summary>
-    Protected Shared Function AnswerMessageBox(action As Action, answer As String) As String()
+    Friend Shared Function AnswerMessageBox(action As Action, answer As String) As String()
         Dim seen As String() = Nothing
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick,
