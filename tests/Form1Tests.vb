@@ -40,29 +40,52 @@ Public Class Form1Tests
         Assert.True(Forms.Form1.Visible)
     End Sub
 
+    ''' <summary>Form1's twelve tiles: add picture, remove picture, saved value name, widget.</summary>
+    Public Shared ReadOnly Tiles As New TheoryData(Of String, String, String, String) From {
+        {"IE", "IE2", "IE", "Internet_Explorer2"},
+        {"Userpcit", "User2", "User", "User"},
+        {"CP", "CP2", "CP", "Control_Panel"},
+        {"Clockpic", "Clock2", "Clock", "Clock"},
+        {"SM", "SM2", "SM", "Shutdown_Manager"},
+        {"Webbypic", "Webby2", "Webby", "WebbyForm"},
+        {"Syspic", "syspic2", "SysInfo", "System_Information2"},
+        {"clippic", "clippic2", "CM", "Clipboard_Manager"},
+        {"SMLpic", "Smlpic2", "SML", "Start_Menu_Launcher"},
+        {"slidepic", "slidepic2", "Custom1", "Custom_Widget"},
+        {"lockpic", "lockpic1", "Lock", "Lock"},
+        {"notespic", "notespic1", "Notes1", "Notes"}}
+
+    <Theory>
+    <MemberData(NameOf(Tiles))>
+    Public Sub EachTileOpensAndClosesItsWidgetAndSavesTheChoice(add As String, remove As String, value As String, widget As String)
+        Dim type = GetType(Evteren.Form1).Assembly.GetType("Evteren." & widget)
+        Forms.Form1.Show()
+        Dim addPicture = Forms.Form1.Controls.Find(add, True).Single()
+        Dim removePicture = Forms.Form1.Controls.Find(remove, True).Single()
+        Click(addPicture)
+        Assert.True(IsOpen(type))
+        Assert.False(addPicture.Visible)
+        Assert.True(removePicture.Visible)
+        Assert.Equal("Added", Key.GetValue(value))
+        Click(removePicture)
+        Assert.False(IsOpen(type))
+        Assert.True(addPicture.Visible)
+        Assert.False(removePicture.Visible)
+        Assert.Equal("Removed", Key.GetValue(value))
+        Click(addPicture)
+        Assert.True(IsOpen(type))
+    End Sub
+
     <Fact>
     Public Sub AddedTilesComeBackAtTheNextStart()
-        Dim tiles = {
-            ("Notes1", GetType(Evteren.Notes), "notespic", "notespic1"),
-            ("Lock", GetType(Evteren.Lock), "lockpic", "lockpic1"),
-            ("IE", GetType(Evteren.Internet_Explorer2), "IE", "IE2"),
-            ("User", GetType(Evteren.User), "Userpcit", "User2"),
-            ("CP", GetType(Evteren.Control_Panel), "CP", "CP2"),
-            ("Clock", GetType(Evteren.Clock), "Clockpic", "Clock2"),
-            ("SM", GetType(Evteren.Shutdown_Manager), "SM", "SM2"),
-            ("Webby", GetType(Evteren.WebbyForm), "Webbypic", "Webby2"),
-            ("SysInfo", GetType(Evteren.System_Information2), "Syspic", "syspic2"),
-            ("CM", GetType(Evteren.Clipboard_Manager), "clippic", "clippic2"),
-            ("SML", GetType(Evteren.Start_Menu_Launcher), "SMLpic", "Smlpic2"),
-            ("Custom1", GetType(Evteren.Custom_Widget), "slidepic", "slidepic2")}
-        For Each tile In tiles
-            Key.SetValue(tile.Item1, "Added")
+        For Each tile In Tiles
+            Key.SetValue(tile(2), "Added")
         Next
         Forms.Form1.Show()
-        For Each tile In tiles
-            Assert.True(IsOpen(tile.Item2), tile.Item1)
-            Assert.False(Forms.Form1.Controls.Find(tile.Item3, True)(0).Visible, tile.Item3)
-            Assert.True(Forms.Form1.Controls.Find(tile.Item4, True)(0).Visible, tile.Item4)
+        For Each tile In Tiles
+            Assert.True(IsOpen(GetType(Evteren.Form1).Assembly.GetType("Evteren." & tile(3))), tile(3))
+            Assert.False(Forms.Form1.Controls.Find(tile(0), True).Single().Visible, tile(0))
+            Assert.True(Forms.Form1.Controls.Find(tile(1), True).Single().Visible, tile(1))
         Next
     End Sub
 
