@@ -38,6 +38,15 @@ Public Class CustomWidgetTests
     End Sub
 
     <Fact>
+    Public Sub TheTwoRedSwatchesSaveTheirOwnPairs()
+        OpenSettings()
+        Click(Forms.Custom_Widget_Options.Red)
+        Assert.Equal("Red", Key.GetValue("CWGradient2"))
+        Click(Forms.Custom_Widget_Options.DarkRed)
+        Assert.Equal("Indian Red", Key.GetValue("CWGradient2"))
+    End Sub
+
+    <Fact>
     Public Sub ADoubleClickStartsTheSavedProgram()
         Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
         Dim script = IO.Path.Combine(folder, "mark.sh")

@@ -13,6 +13,16 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub StartShowsTheSplashWithTheNameThenTheMainWindow()
+        Dim app As New Evteren.My.MyApplication()
+        For Each stage In {"OnCreateSplashScreen", "OnCreateMainForm"}
+            GetType(Evteren.My.MyApplication).GetMethod(stage, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(app, Nothing)
+        Next
+        Assert.Equal("Evteren", DirectCast(app.SplashScreen, Evteren.splash).Label1.Text)
+        Assert.Same(Forms.Form1, GetType(Evteren.My.MyApplication).GetProperty("MainForm", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(app))
+    End Sub
+
+    <Fact>
     Public Sub MoveToTrayHidesTheWindowAndTheIconBringsItBack()
         Forms.Form1.Show()
         Forms.Form1.Button2.PerformClick()
