@@ -26,6 +26,25 @@ Public Class CustomWidgetTests
     End Sub
 
     <Fact>
+    Public Sub BrowsingForTheProgramFillsInTheChosenFile()
+        OpenSettings()
+        Dim dialog = Forms.Custom_Widget_Options.OpenFileDialog1
+        Dim field = Function(name As String) GetType(FileDialog).GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(dialog)
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick,
+            Sub()
+                If Not DirectCast(field("form"), Form).Visible Then Return
+                timer.Stop()
+                DirectCast(field("fileNameComboBox"), ComboBox).Text = "/bin/sh"
+                DirectCast(field("openSaveButton"), Button).PerformClick()
+            End Sub
+        timer.Start()
+        Forms.Custom_Widget_Options.Button1.PerformClick()
+        timer.Dispose()
+        Assert.Equal("/bin/sh", Forms.Custom_Widget_Options.TextBox2.Text)
+    End Sub
+
+    <Fact>
     Public Sub ASwatchAndApplyRepaintTheWidgetInThatPair()
         OpenSettings()
         Dim before = Forms.Custom_Widget
