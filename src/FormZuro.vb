@@ -115,17 +115,16 @@ Public Class FormZuro
     End Sub
 
     Private Sub Go_Click(sender As Object, e As EventArgs) Handles Go.Click
-        ' Clipboard.SetText rejects an empty string, and no On Error is active yet. An empty
-        ' address box therefore raises here before any navigation.
-        Clipboard.SetText(URL.Text, TextDataFormat.Text)
+        ' The typed address is kept here rather than on the clipboard, which stays as it was.
+        Dim typed As String = URL.Text
         If Browser1.Visible Then
             ' Once reached, On Error Resume Next stays in force for the rest of the procedure, not
             ' only inside this If block.
             On Error Resume Next
             Browser1.Navigate(URL.Text)
-            ' Browser1's Navigating handler rewrites URL.Text to the browser's Url. This puts back
-            ' the typed address that was saved to the clipboard above.
-            URL.Text = Clipboard.GetText()
+            ' Browser1's Navigating handler rewrites URL.Text to the address being loaded. This
+            ' puts back the typed address kept above.
+            URL.Text = typed
         End If
         If Browser2.Visible Then
             On Error Resume Next
@@ -142,7 +141,9 @@ Public Class FormZuro
     End Sub
 
     Private Sub Browser1_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles Browser1.DocumentCompleted
-
+        ' The title of the new page is known only once it has loaded.
+        TabLabel1.Text = Browser1.DocumentTitle
+        Me.Text = (Browser1.DocumentTitle & ": Zuro")
     End Sub
 
     Private Sub Browser2_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles Browser2.DocumentCompleted
@@ -152,10 +153,11 @@ Public Class FormZuro
         On Error Resume Next
         Dim response As HttpWebResponse = request.GetResponse()
         Dim responseStream As IO.Stream = response.GetResponseStream()
-        ' An Image made by FromStream needs its stream open for as long as it is drawn. Closing
-        ' the response would break SiteIcon.
-        Dim x As Image = Image.FromStream(responseStream)
-        If responseStream.WriteTimeout Then
+        ' An Image made by FromStream needs its stream open for as long as it is drawn, so the
+        ' icon is copied into a Bitmap of its own and the response is closed.
+        Dim x As Image = New Bitmap(Image.FromStream(responseStream))
+        response.Close()
+        If x IsNot Nothing Then
             SiteIcon.Image = x
         Else
             SiteIcon.Image = Nothing
@@ -175,15 +177,16 @@ Public Class FormZuro
     End Sub
 
     Private Sub Browser3_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles Browser3.DocumentCompleted
+        On Error Resume Next
         Dim favurl As String = "http://" & Me.Browser3.Url.Host & "/favicon.ico"
 
         Dim request As WebRequest = HttpWebRequest.Create(favurl)
-        ' No On Error is active here, so a failed request or an undecodable icon raises out of
-        ' this handler and the tab label is not updated.
+        ' A failed request or an undecodable icon is skipped, and the tab label is still updated.
         Dim response As HttpWebResponse = request.GetResponse()
         Dim responseStream As IO.Stream = response.GetResponseStream()
-        Dim x As Image = Image.FromStream(responseStream)
-        If responseStream.WriteTimeout Then
+        Dim x As Image = New Bitmap(Image.FromStream(responseStream))
+        response.Close()
+        If x IsNot Nothing Then
             SiteIcon.Image = x
         Else
             SiteIcon.Image = Nothing
@@ -203,15 +206,16 @@ Public Class FormZuro
     End Sub
 
     Private Sub Browser4_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles Browser4.DocumentCompleted
+        On Error Resume Next
         Dim favurl As String = "http://" + Me.Browser4.Url.Host + "/favicon.ico"
 
         Dim request As WebRequest = HttpWebRequest.Create(favurl)
-        ' No On Error is active here, so a failed request or an undecodable icon raises out of
-        ' this handler and the tab label is not updated.
+        ' A failed request or an undecodable icon is skipped, and the tab label is still updated.
         Dim response As HttpWebResponse = request.GetResponse()
         Dim responseStream As IO.Stream = response.GetResponseStream()
-        Dim x As Image = Image.FromStream(responseStream)
-        If responseStream.WriteTimeout Then
+        Dim x As Image = New Bitmap(Image.FromStream(responseStream))
+        response.Close()
+        If x IsNot Nothing Then
             SiteIcon.Image = x
         Else
             SiteIcon.Image = Nothing
@@ -234,11 +238,12 @@ Public Class FormZuro
 
     ''' <summary>
     ''' Two handlers here, this one and Browser1_Navigating1, both handle Browser1.Navigating, and
-    ''' each runs on every navigation. Resume Next covers Url being Nothing before the first page.
+    ''' each runs on every navigation. Browser1.Url is still the previous page here, so the address
+    ''' comes from the event.
     ''' </summary>
     Private Sub Browser1_Navigating(sender As Object, e As WebBrowserNavigatingEventArgs) Handles Browser1.Navigating
         On Error Resume Next
-        URL.Text = Browser1.Url.ToString()
+        URL.Text = e.Url.ToString()
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs)
@@ -350,8 +355,9 @@ Public Class FormZuro
         On Error Resume Next
         Dim response As HttpWebResponse = request.GetResponse()
         Dim responseStream As IO.Stream = response.GetResponseStream()
-        Dim x As Image = Image.FromStream(responseStream)
-        If responseStream.WriteTimeout Then
+        Dim x As Image = New Bitmap(Image.FromStream(responseStream))
+        response.Close()
+        If x IsNot Nothing Then
             SiteIcon.Image = x
         Else
             SiteIcon.Image = Nothing
@@ -410,14 +416,15 @@ Public Class FormZuro
 
     Private Sub Browser2_Navigating(sender As Object, e As WebBrowserNavigatingEventArgs) Handles Browser2.Navigating
         On Error Resume Next
-        Dim favurl As String = "http://" & Me.Browser1.Url.Host & "/favicon.ico"
+        Dim favurl As String = "http://" & Me.Browser2.Url.Host & "/favicon.ico"
 
         Dim request As WebRequest = HttpWebRequest.Create(favurl)
         On Error Resume Next
         Dim response As HttpWebResponse = request.GetResponse()
         Dim responseStream As IO.Stream = response.GetResponseStream()
-        Dim x As Image = Image.FromStream(responseStream)
-        If responseStream.WriteTimeout Then
+        Dim x As Image = New Bitmap(Image.FromStream(responseStream))
+        response.Close()
+        If x IsNot Nothing Then
             SiteIcon.Image = x
         Else
             SiteIcon.Image = Nothing
@@ -426,25 +433,28 @@ Public Class FormZuro
         Dim shot As New WebsitesScreenshot.WebsitesScreenshot
 
         With shot
-            If .CaptureWebpage(Browser1.Url.ToString) = WebsitesScreenshot.WebsitesScreenshot.Result.Captured Then
+            If .CaptureWebpage(Browser2.Url.ToString) = WebsitesScreenshot.WebsitesScreenshot.Result.Captured Then
                 Dim imgpages As Bitmap = .GetImage()
             End If
         End With
         On Error Resume Next
         shot.Dispose()
-        TabLabel2.Text = Browser1.DocumentTitle
-        Me.Text = (Browser1.DocumentTitle & ": Zuro")
+        TabLabel2.Text = Browser2.DocumentTitle
+        Me.Text = (Browser2.DocumentTitle & ": Zuro")
     End Sub
 
     Private Sub Browser3_Navigating(sender As Object, e As WebBrowserNavigatingEventArgs) Handles Browser3.Navigating
-        Dim favurl As String = "http://" & Me.Browser1.Url.Host & "/favicon.ico"
+        ' Url is Nothing until this tab has loaded a page.
+        On Error Resume Next
+        Dim favurl As String = "http://" & Me.Browser3.Url.Host & "/favicon.ico"
 
         Dim request As WebRequest = HttpWebRequest.Create(favurl)
         On Error Resume Next
         Dim response As HttpWebResponse = request.GetResponse()
         Dim responseStream As IO.Stream = response.GetResponseStream()
-        Dim x As Image = Image.FromStream(responseStream)
-        If responseStream.WriteTimeout Then
+        Dim x As Image = New Bitmap(Image.FromStream(responseStream))
+        response.Close()
+        If x IsNot Nothing Then
             SiteIcon.Image = x
         Else
             SiteIcon.Image = Nothing
@@ -453,25 +463,28 @@ Public Class FormZuro
         Dim shot As New WebsitesScreenshot.WebsitesScreenshot
 
         With shot
-            If .CaptureWebpage(Browser1.Url.ToString) = WebsitesScreenshot.WebsitesScreenshot.Result.Captured Then
+            If .CaptureWebpage(Browser3.Url.ToString) = WebsitesScreenshot.WebsitesScreenshot.Result.Captured Then
                 Dim imgpages As Bitmap = .GetImage()
             End If
         End With
         On Error Resume Next
         shot.Dispose()
-        TabLabel3.Text = Browser1.DocumentTitle
+        TabLabel3.Text = Browser3.DocumentTitle
         Me.Text = (Browser3.DocumentTitle & ": Zuro")
     End Sub
 
     Private Sub Browser4_Navigating(sender As Object, e As WebBrowserNavigatingEventArgs) Handles Browser4.Navigating
-        Dim favurl As String = "http://" & Me.Browser1.Url.Host & "/favicon.ico"
+        ' Url is Nothing until this tab has loaded a page.
+        On Error Resume Next
+        Dim favurl As String = "http://" & Me.Browser4.Url.Host & "/favicon.ico"
 
         Dim request As WebRequest = HttpWebRequest.Create(favurl)
         On Error Resume Next
         Dim response As HttpWebResponse = request.GetResponse()
         Dim responseStream As IO.Stream = response.GetResponseStream()
-        Dim x As Image = Image.FromStream(responseStream)
-        If responseStream.WriteTimeout Then
+        Dim x As Image = New Bitmap(Image.FromStream(responseStream))
+        response.Close()
+        If x IsNot Nothing Then
             SiteIcon.Image = x
         Else
             SiteIcon.Image = Nothing
@@ -480,13 +493,13 @@ Public Class FormZuro
         Dim shot As New WebsitesScreenshot.WebsitesScreenshot
 
         With shot
-            If .CaptureWebpage(Browser1.Url.ToString) = WebsitesScreenshot.WebsitesScreenshot.Result.Captured Then
+            If .CaptureWebpage(Browser4.Url.ToString) = WebsitesScreenshot.WebsitesScreenshot.Result.Captured Then
                 Dim imgpages As Bitmap = .GetImage()
             End If
         End With
         On Error Resume Next
         shot.Dispose()
-        TabLabel4.Text = Browser1.DocumentTitle
+        TabLabel4.Text = Browser4.DocumentTitle
         Me.Text = (Browser4.DocumentTitle & ": Zuro")
     End Sub
 
@@ -571,6 +584,8 @@ Public Class FormZuro
         Browser2.Visible = False
         Browser3.Visible = False
         ControlsPanel.BringToFront()
+        On Error Resume Next
+        URL.Text = Browser4.Url.ToString
         TabLabel4.Text = Browser4.DocumentTitle
     End Sub
 
