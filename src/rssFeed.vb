@@ -11,12 +11,13 @@ Public Class rssFeed
             ' Skips an empty or whitespace-only address.
             If TextBoxWebAddress.Text.Trim <> Nothing Then
                 ' The text is passed to ReadXml as a URL or file path, and Auto infers the schema
-                ' from the feed.
+                ' from the feed. Reset drops the previous feed's tables first.
+                objDataset.Reset()
                 objDataset.ReadXml(TextBoxWebAddress.Text.Trim, XmlReadMode.Auto)
                 Label1.Text = objDataset.GetXml()
             End If
         Catch ex As Exception
-            objDataset = Nothing
+            objDataset = New DataSet
             MessageBox.Show(ex.Message.ToString)
         End Try
 
