@@ -42,7 +42,7 @@ Public Class BackScreen
         Label2.Text = Environment.UserName
         ' The avatar is a bitmap named after the user in their Temp folder. If it cannot be
         ' loaded, the PictureBox shows its ErrorImage.
-        PictureBox1.ImageLocation = "C:\Users\" & Environment.UserName & "\AppData\Local\Temp\" & Environment.UserName & ".bmp"
+        PictureBox1.ImageLocation = IO.Path.Combine(IO.Path.GetTempPath(), Environment.UserName & ".bmp")
 
     End Sub
 
@@ -68,17 +68,17 @@ Public Class BackScreen
 
     Private Sub RestartToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RestartToolStripMenuItem.Click
         On Error Resume Next
-        Process.Start("C:\Windows\System32\restart.exe")
+        Process.Start("C:\Windows\System32\shutdown.exe", "/r /t 0")
     End Sub
 
     Private Sub ShutdownjToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShutdownjToolStripMenuItem.Click
         On Error Resume Next
-        Process.Start("C:\Windows\System32\shutdown.exe")
+        Process.Start("C:\Windows\System32\shutdown.exe", "/s /t 0")
     End Sub
 
     Private Sub ChangeAvatarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChangeAvatarToolStripMenuItem.Click
         On Error Resume Next
-        ' A relative path resolves against the current working directory.
-        Process.Start("Resources\Files\Change Avatar")
+        ' The tool lies under the program's own folder, whatever folder it was started from.
+        Process.Start(IO.Path.Combine(Application.StartupPath, "Resources\Files\Change Avatar"))
     End Sub
 End Class
