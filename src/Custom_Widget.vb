@@ -90,6 +90,8 @@ Public Class Custom_Widget
         bmp = New Bitmap(Me.Width, Me.Height)
         grx = Graphics.FromImage(bmp)
         grx.FillRectangle(GradientBrush, New Rectangle(0, 0, Me.Width, Me.Height))
+        grx.Dispose()
+        GradientBrush.Dispose()
         Me.BackgroundImage = bmp
         Me.BackgroundImageLayout = ImageLayout.Stretch
 
@@ -106,6 +108,8 @@ Public Class Custom_Widget
         bmp = New Bitmap(Me.Width, Me.Height)
         grx = Graphics.FromImage(bmp)
         grx.FillRectangle(GradientBrush, New Rectangle(0, 0, Me.Width, Me.Height))
+        grx.Dispose()
+        GradientBrush.Dispose()
         Me.BackgroundImage = bmp
         Me.BackgroundImageLayout = ImageLayout.Stretch
         UseGradient = True
@@ -124,7 +128,8 @@ Public Class Custom_Widget
 
     Private Sub Custom_Widget_MouseDoubleClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDoubleClick
         ' The inner GetValue reads the same value again, so the effective default is only
-        ' C:\Windows\notepad.exe. A launch failure here is not caught.
+        ' C:\Windows\notepad.exe. A failed launch is ignored, as from the icon.
+        On Error Resume Next
         Process.Start(My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).OpenSubKey("CW1", True).GetValue("ProgLink", My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).OpenSubKey("CW1", True).GetValue("ProgLink", "C:\Windows\notepad.exe")))
     End Sub
 
@@ -165,7 +170,7 @@ Public Class Custom_Widget
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.MouseDoubleClick
-        ' Unlike the form's double-click, a failed launch from the icon is ignored.
+        ' As with the form's double-click, a failed launch from the icon is ignored.
         On Error Resume Next
         Process.Start(My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).OpenSubKey("CW1", True).GetValue("ProgLink", My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).OpenSubKey("CW1", True).GetValue("ProgLink", "C:\Windows\notepad.exe")))
     End Sub

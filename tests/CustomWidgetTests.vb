@@ -80,5 +80,8 @@ Public Class CustomWidgetTests
             Threading.Thread.Sleep(100)
         Loop
         Assert.True(IO.File.Exists(IO.Path.Combine(folder, "started")))
+        ' A saved program that is no longer there is ignored.
+        Key.OpenSubKey("CW1", True).SetValue("ProgLink", IO.Path.Combine(folder, "gone"))
+        DoubleClick(Forms.Custom_Widget)
     End Sub
 End Class
