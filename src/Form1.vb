@@ -27,9 +27,9 @@ Public Class Form1
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("User", "Added", Microsoft.Win32.RegistryValueKind.String)
         If User_Options.CheckBox1.Checked = True Then
             ' The user picture path is set only when User_Options.CheckBox1 is checked, and only
-            ' in this handler. For example, for a user named "ann" the path is
-            ' C:\Users\ann\AppData\Local\Temp\ann.bmp.
-            User.PictureBox1.ImageLocation = "C:\Users\" & Environment.UserName & "\AppData\Local\Temp\" & Environment.UserName & ".bmp"
+            ' in this handler. For example, for a user named "ann" the path is ann.bmp in the
+            ' user's Temp folder.
+            User.PictureBox1.ImageLocation = IO.Path.Combine(IO.Path.GetTempPath(), Environment.UserName & ".bmp")
         End If
     End Sub
 
@@ -89,7 +89,7 @@ Public Class Form1
             ' Windows shutting down, skip the prompt and close normally. End stops the whole
             ' process at once, so every open tile window goes with it, but the registry values
             ' stay, and the tiles come back at the next start.
-            If MsgBox("Your tiles will be removed once you Exit. They will visible on next startup" & vbCr & "Do you want to continue?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
+            If MsgBox("Your tiles will be removed once you Exit. They will visible on next startup" & vbCr & "Do you want to continue?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
                 End
             Else
                 ' Cancelling the close keeps the application and its tiles running.

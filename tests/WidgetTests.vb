@@ -25,7 +25,7 @@ Public Class WidgetTests
         Forms.User.ContextMenuStrip.Items(0).PerformClick()
         Forms.User_Options.Close()
         Click(Forms.Form1.Userpcit)
-        Assert.Equal("C:\Users\" & Environment.UserName & "\AppData\Local\Temp\" & Environment.UserName & ".bmp", Forms.User.PictureBox1.ImageLocation)
+        Assert.Equal(IO.Path.Combine(IO.Path.GetTempPath(), Environment.UserName & ".bmp"), Forms.User.PictureBox1.ImageLocation)
     End Sub
 
     <Fact>
