@@ -66,6 +66,8 @@ Public Class BUILD
         Dim B As New Bitmap(Me.Width, Me.Height)
         Dim G As Graphics = Graphics.FromImage(B)
         G.FillRectangle(LGB, New Rectangle(0, 0, Me.Width, Me.Height))
+        G.Dispose()
+        LGB.Dispose()
         Me.BackgroundImage = B
         Me.BackgroundImageLayout = ImageLayout.Stretch
 

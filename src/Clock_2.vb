@@ -48,6 +48,7 @@ Public Class Clock_2
         Dim bmp As New Bitmap(Me.Width, Me.Height)
         Dim g As Graphics = Graphics.FromImage(bmp)
         g.FillRectangle(Me.gradBrush, New Rectangle(0, 0, Me.Width, Me.Height))
+        g.Dispose()
         Me.BackgroundImage = bmp
         Me.BackgroundImageLayout = ImageLayout.Stretch
 

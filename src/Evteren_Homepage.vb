@@ -27,6 +27,8 @@ Public Class Evteren_Homepage
         Dim g As Graphics = Graphics.FromImage(b)
         Dim lgbr As New LinearGradientBrush(New Point(0, 0), New Point(Me.Width, Me.Height), Grad1, Grad2)
         g.FillRectangle(lgbr, New Rectangle(0, 0, Me.Width, Me.Height))
+        g.Dispose()
+        lgbr.Dispose()
         Me.BackgroundImage = b
         ' Stretch keeps the bitmap covering the form if the form's size changes later.
         Me.BackgroundImageLayout = ImageLayout.Stretch
@@ -132,7 +134,12 @@ Public Class Evteren_Homepage
         Dim g As Graphics = Graphics.FromImage(b)
         Dim lgbr As New LinearGradientBrush(New Point(0, 0), New Point(Me.Width, Me.Height), Grad1, Grad2)
         g.FillRectangle(lgbr, New Rectangle(0, 0, Me.Width, Me.Height))
+        g.Dispose()
+        lgbr.Dispose()
+        ' The bitmap painted at load is released once this one replaces it.
+        Dim old As Image = Me.BackgroundImage
         Me.BackgroundImage = b
+        If old IsNot Nothing Then old.Dispose()
         Me.BackgroundImageLayout = ImageLayout.Stretch
     End Sub
 #End Region

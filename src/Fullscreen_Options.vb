@@ -5,8 +5,10 @@ Public Class Fullscreen_Options
             My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("BackColor", "", Microsoft.Win32.RegistryValueKind.String)
             My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Background", OpenFileDialog1.FileName, Microsoft.Win32.RegistryValueKind.String)
             ' Loads from the path just saved; Image.FromFile keeps that file open while the image
-            ' is in use.
+            ' is in use, so the image it replaces is released.
+            Dim old As Image = BackScreen.BackgroundImage
             BackScreen.BackgroundImage = Image.FromFile(My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).GetValue("Background", ""))
+            If old IsNot Nothing Then old.Dispose()
         End If
 
     End Sub

@@ -154,6 +154,8 @@ Public Class Internet_Explorer2
         Dim bmp As New System.Drawing.Bitmap(Me.Width, Me.Height)
         Dim g As Graphics = Graphics.FromImage(bmp)
         g.FillRectangle(lg, New Rectangle(0, 0, Me.Width, Me.Height))
+        g.Dispose()
+        lg.Dispose()
         Me.BackgroundImage = bmp
         ' Stretch keeps the bitmap covering the window if the size later differs from the size it
         ' was drawn at.

@@ -141,6 +141,8 @@ Public Class WebbyForm
         Dim bmp As New Bitmap(Me.Width, Me.Height)
         Dim g As Graphics = Graphics.FromImage(bmp)
         g.FillRectangle(linearBrush, New Rectangle(0, 0, Me.Width, Me.Height))
+        g.Dispose()
+        linearBrush.Dispose()
 
         Me.BackgroundImage = bmp
         ' The bitmap matches the form size at load, and Stretch keeps it covering the form after a
