@@ -534,6 +534,8 @@ Public Class FormZuro
         Browser4.Visible = False
         ControlsPanel.BringToFront()
         TabLabel1.Text = Browser1.DocumentTitle
+        ' Url is Nothing until the first page has loaded.
+        On Error Resume Next
         URL.Text = Browser1.Url.ToString
     End Sub
 

@@ -22,4 +22,12 @@ Public Class FormZuroTests
         Raise(Forms.FormZuro.Browser1, "OnNavigating", New WebBrowserNavigatingEventArgs(New Uri("http://www.site.example/page"), ""))
         Assert.Equal("http://www.site.example/page", Forms.FormZuro.URL.Text)
     End Sub
+
+    <Fact>
+    Public Sub TheFirstTabCanBeChosenBeforeItsPageHasLoaded()
+        Forms.FormZuro.Show()
+        Click(Forms.FormZuro.TabPanel2)
+        Click(Forms.FormZuro.Panel2)
+        Assert.True(Forms.FormZuro.Browser1.Visible)
+    End Sub
 End Class
