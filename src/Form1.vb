@@ -13,14 +13,14 @@ Public Class Form1
     ''' This is the pattern for the tiles kept on this form: show the tile, swap the add picture for
     ''' the remove picture, then save "Added" under the tile's value name.
     ''' </summary>
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IE.Click
+    Private Sub IE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IE.Click
         Internet_Explorer2.Visible = True
         IE.Visible = False
         IE2.Visible = True
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("IE", "Added", Microsoft.Win32.RegistryValueKind.String)
     End Sub
 
-    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Userpcit.Click
+    Private Sub Userpcit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Userpcit.Click
         User.Visible = True
         Userpcit.Visible = False
         User2.Visible = True
@@ -33,14 +33,14 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CP.Click
+    Private Sub CP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CP.Click
         Control_Panel.Visible = True
         CP.Visible = False
         CP2.Visible = True
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CP", "Added", Microsoft.Win32.RegistryValueKind.String)
     End Sub
 
-    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Clockpic.Click
+    Private Sub Clockpic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Clockpic.Click
         Clock.Visible = True
         Clockpic.Visible = False
         Clock2.Visible = True
@@ -48,31 +48,31 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Undoes PictureBox1_Click. It hides the tile, restores the add picture and saves "Removed"
+    ''' Undoes IE_Click. It hides the tile, restores the add picture and saves "Removed"
     ''' under the same "IE" value name.
     ''' </summary>
-    Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IE2.Click
+    Private Sub IE2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IE2.Click
         Internet_Explorer2.Visible = False
         IE.Visible = True
         IE2.Visible = False
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("IE", "Removed", Microsoft.Win32.RegistryValueKind.String)
     End Sub
 
-    Private Sub PictureBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles User2.Click
+    Private Sub User2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles User2.Click
         User.Visible = False
         Userpcit.Visible = True
         User2.Visible = False
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("User", "Removed", Microsoft.Win32.RegistryValueKind.String)
     End Sub
 
-    Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CP2.Click
+    Private Sub CP2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CP2.Click
         Control_Panel.Visible = False
         CP.Visible = True
         CP2.Visible = False
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CP", "Removed", Microsoft.Win32.RegistryValueKind.String)
     End Sub
 
-    Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Clock2.Click
+    Private Sub Clock2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Clock2.Click
         Clock.Visible = False
         Clockpic.Visible = True
         Clock2.Visible = False
@@ -202,14 +202,14 @@ Public Class Form1
     ''' Show uses the form's default instance. After Close disposes it, the next access to the
     ''' default instance creates a new one, so a tile can be added again after it was removed.
     ''' </summary>
-    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SM.Click
+    Private Sub SM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SM.Click
         Shutdown_Manager.Show()
         SM2.Visible = True
         SM.Visible = False
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("SM", "Added", Microsoft.Win32.RegistryValueKind.String)
     End Sub
 
-    Private Sub PictureBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SM2.Click
+    Private Sub SM2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SM2.Click
         ' Close must run before "Removed" is saved so that the window and the stored choice agree.
         Shutdown_Manager.Close()
         SM2.Visible = False
@@ -222,14 +222,14 @@ Public Class Form1
         Process.Start("www.exampleblog.example")
     End Sub
 
-    Private Sub PictureBox11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Webbypic.Click
+    Private Sub Webbypic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Webbypic.Click
         WebbyForm.Show()
         Webby2.Visible = True
         Webbypic.Visible = False
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Webby", "Added", Microsoft.Win32.RegistryValueKind.String)
     End Sub
 
-    Private Sub PictureBox12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Webby2.Click
+    Private Sub Webby2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Webby2.Click
         WebbyForm.Close()
         Webby2.Visible = False
         Webbypic.Visible = True
@@ -272,7 +272,7 @@ Public Class Form1
     ''' <summary>
     ''' Writes the "CM" value name, which Form1_Load reads back for the Clipboard_Manager tile.
     ''' </summary>
-    Private Sub PictureBox1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clippic.Click
+    Private Sub clippic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clippic.Click
         Clipboard_Manager.Show()
         clippic.Visible = False
         clippic2.Visible = True
@@ -341,7 +341,7 @@ Public Class Form1
     ''' Writes the "Notes1" value name. The add and remove pictures for Notes are notespic and
     ''' notespic1.
     ''' </summary>
-    Private Sub PictureBox1_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles notespic.Click
+    Private Sub notespic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles notespic.Click
         Notes.Show()
         notespic.Visible = False
         notespic1.Visible = True
