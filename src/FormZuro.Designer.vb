@@ -32,7 +32,7 @@ Partial Class FormZuro
         Me.TabLabel4 = New System.Windows.Forms.Label()
         Me.TabPanel3 = New System.Windows.Forms.Panel()
         Me.TabLabel3 = New System.Windows.Forms.Label()
-        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.TabPanel1 = New System.Windows.Forms.Panel()
         Me.TabLabel1 = New System.Windows.Forms.Label()
         Me.TabPanel2 = New System.Windows.Forms.Panel()
         Me.TabLabel2 = New System.Windows.Forms.Label()
@@ -53,7 +53,7 @@ Partial Class FormZuro
         CType(Me.PictureBox5, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPanel4.SuspendLayout()
         Me.TabPanel3.SuspendLayout()
-        Me.Panel2.SuspendLayout()
+        Me.TabPanel1.SuspendLayout()
         Me.TabPanel2.SuspendLayout()
         Me.ControlsPanel.SuspendLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -101,7 +101,7 @@ Partial Class FormZuro
         Me.TabControl1.Controls.Add(Me.PictureBox5)
         Me.TabControl1.Controls.Add(Me.TabPanel4)
         Me.TabControl1.Controls.Add(Me.TabPanel3)
-        Me.TabControl1.Controls.Add(Me.Panel2)
+        Me.TabControl1.Controls.Add(Me.TabPanel1)
         Me.TabControl1.Controls.Add(Me.TabPanel2)
         Me.TabControl1.Controls.Add(Me.StatusText)
         Me.TabControl1.Dock = System.Windows.Forms.DockStyle.Top
@@ -164,14 +164,14 @@ Partial Class FormZuro
         Me.TabLabel3.Text = "New Tab"
         Me.TabLabel3.Visible = False
         '
-        'Panel2
+        'TabPanel1
         '
-        Me.Panel2.BackColor = System.Drawing.SystemColors.ActiveCaption
-        Me.Panel2.Controls.Add(Me.TabLabel1)
-        Me.Panel2.Location = New System.Drawing.Point(12, 12)
-        Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(165, 38)
-        Me.Panel2.TabIndex = 3
+        Me.TabPanel1.BackColor = System.Drawing.SystemColors.ActiveCaption
+        Me.TabPanel1.Controls.Add(Me.TabLabel1)
+        Me.TabPanel1.Location = New System.Drawing.Point(12, 12)
+        Me.TabPanel1.Name = "TabPanel1"
+        Me.TabPanel1.Size = New System.Drawing.Size(165, 38)
+        Me.TabPanel1.TabIndex = 3
         '
         'TabLabel1
         '
@@ -397,7 +397,7 @@ Partial Class FormZuro
         CType(Me.PictureBox5, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabPanel4.ResumeLayout(False)
         Me.TabPanel3.ResumeLayout(False)
-        Me.Panel2.ResumeLayout(False)
+        Me.TabPanel1.ResumeLayout(False)
         Me.TabPanel2.ResumeLayout(False)
         Me.ControlsPanel.ResumeLayout(False)
         Me.ControlsPanel.PerformLayout()
@@ -414,7 +414,7 @@ Partial Class FormZuro
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents TabPanel1 As System.Windows.Forms.Panel
     Friend WithEvents TabLabel1 As System.Windows.Forms.Label
     Friend WithEvents TabControl1 As System.Windows.Forms.Panel
     Friend WithEvents TabsHide As System.Windows.Forms.Timer
@@ -430,7 +430,7 @@ Partial Class FormZuro
     Friend WithEvents Browser4 As System.Windows.Forms.WebBrowser
     Friend WithEvents Browser3 As System.Windows.Forms.WebBrowser
     Friend WithEvents Browser2 As System.Windows.Forms.WebBrowser
-    Friend WithEvents ImageListPinedSites As System.Windows.Forms.ImageList
+    Friend WithEvents ImageListPinnedSites As System.Windows.Forms.ImageList
     Friend WithEvents ImageListHistory As System.Windows.Forms.ImageList
     Friend WithEvents About As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox

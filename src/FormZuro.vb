@@ -10,7 +10,7 @@ Imports System.Drawing
 ''' </summary>
 Public Class FormZuro
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FormZuro_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' CreateSubKey opens the key if it already exists. It runs before any read because
         ' OpenSubKey returns Nothing for a missing key, and the chained GetValue calls would then
         ' fail.
@@ -143,7 +143,7 @@ Public Class FormZuro
     Private Sub Browser1_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles Browser1.DocumentCompleted
         ' The title of the new page is known only once it has loaded.
         TabLabel1.Text = Browser1.DocumentTitle
-        Me.Text = (Browser1.DocumentTitle & ": Zuro")
+        Me.Text = Browser1.DocumentTitle & ": Zuro"
     End Sub
 
     Private Sub Browser2_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles Browser2.DocumentCompleted
@@ -155,10 +155,10 @@ Public Class FormZuro
         Dim responseStream As IO.Stream = response.GetResponseStream()
         ' An Image made by FromStream needs its stream open for as long as it is drawn, so the
         ' icon is copied into a Bitmap of its own and the response is closed.
-        Dim x As Image = New Bitmap(Image.FromStream(responseStream))
+        Dim favicon As Image = New Bitmap(Image.FromStream(responseStream))
         response.Close()
-        If x IsNot Nothing Then
-            SiteIcon.Image = x
+        If favicon IsNot Nothing Then
+            SiteIcon.Image = favicon
         Else
             SiteIcon.Image = Nothing
         End If
@@ -167,7 +167,7 @@ Public Class FormZuro
 
         With shot
             If .CaptureWebpage(Browser2.Url.ToString) = WebsitesScreenshot.WebsitesScreenshot.Result.Captured Then
-                Dim imgpages As Bitmap = .GetImage()
+                .GetImage()
             End If
         End With
         shot.Dispose()
@@ -184,10 +184,10 @@ Public Class FormZuro
         ' A failed request or an undecodable icon is skipped, and the tab label is still updated.
         Dim response As HttpWebResponse = request.GetResponse()
         Dim responseStream As IO.Stream = response.GetResponseStream()
-        Dim x As Image = New Bitmap(Image.FromStream(responseStream))
+        Dim favicon As Image = New Bitmap(Image.FromStream(responseStream))
         response.Close()
-        If x IsNot Nothing Then
-            SiteIcon.Image = x
+        If favicon IsNot Nothing Then
+            SiteIcon.Image = favicon
         Else
             SiteIcon.Image = Nothing
         End If
@@ -196,7 +196,7 @@ Public Class FormZuro
 
         With shot
             If .CaptureWebpage(Browser3.Url.ToString) = WebsitesScreenshot.WebsitesScreenshot.Result.Captured Then
-                Dim imgpages As Bitmap = .GetImage()
+                .GetImage()
             End If
         End With
         On Error Resume Next
@@ -213,10 +213,10 @@ Public Class FormZuro
         ' A failed request or an undecodable icon is skipped, and the tab label is still updated.
         Dim response As HttpWebResponse = request.GetResponse()
         Dim responseStream As IO.Stream = response.GetResponseStream()
-        Dim x As Image = New Bitmap(Image.FromStream(responseStream))
+        Dim favicon As Image = New Bitmap(Image.FromStream(responseStream))
         response.Close()
-        If x IsNot Nothing Then
-            SiteIcon.Image = x
+        If favicon IsNot Nothing Then
+            SiteIcon.Image = favicon
         Else
             SiteIcon.Image = Nothing
         End If
@@ -225,7 +225,7 @@ Public Class FormZuro
 
         With shot
             If .CaptureWebpage(Browser4.Url.ToString) = WebsitesScreenshot.WebsitesScreenshot.Result.Captured Then
-                Dim imgpages As Bitmap = .GetImage()
+                .GetImage()
             End If
         End With
         shot.Dispose()
@@ -355,10 +355,10 @@ Public Class FormZuro
         On Error Resume Next
         Dim response As HttpWebResponse = request.GetResponse()
         Dim responseStream As IO.Stream = response.GetResponseStream()
-        Dim x As Image = New Bitmap(Image.FromStream(responseStream))
+        Dim favicon As Image = New Bitmap(Image.FromStream(responseStream))
         response.Close()
-        If x IsNot Nothing Then
-            SiteIcon.Image = x
+        If favicon IsNot Nothing Then
+            SiteIcon.Image = favicon
         Else
             SiteIcon.Image = Nothing
         End If
@@ -367,21 +367,21 @@ Public Class FormZuro
 
         With shot
             If .CaptureWebpage(Browser1.Url.ToString) = WebsitesScreenshot.WebsitesScreenshot.Result.Captured Then
-                Dim imgpages As Bitmap = .GetImage()
+                .GetImage()
             End If
         End With
         On Error Resume Next
         shot.Dispose()
         TabLabel1.Text = Browser1.DocumentTitle
-        Me.Text = (Browser1.DocumentTitle & ": Zuro")
+        Me.Text = Browser1.DocumentTitle & ": Zuro"
     End Sub
 
     Private Sub TabImage1_MouseHover(sender As Object, e As EventArgs)
-        Panel2.BackColor = Color.Transparent
+        TabPanel1.BackColor = Color.Transparent
     End Sub
 
     Private Sub TabImage1_MouseLeave(sender As Object, e As EventArgs)
-        Panel2.BackColor = SystemColors.AppWorkspace
+        TabPanel1.BackColor = SystemColors.AppWorkspace
     End Sub
     Private Sub TabImage2_MouseHover(sender As Object, e As EventArgs)
         TabPanel2.BackColor = Color.Transparent
@@ -390,10 +390,10 @@ Public Class FormZuro
     Private Sub TabImage2_MouseLeave(sender As Object, e As EventArgs)
         TabPanel2.BackColor = SystemColors.AppWorkspace
     End Sub
-    Private Sub Tab3Panel7_MouseHover(sender As Object, e As EventArgs)
+    Private Sub TabImage3_MouseHover(sender As Object, e As EventArgs)
         TabPanel3.BackColor = Color.Transparent
     End Sub
-    Private Sub Tab3Panel7_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub TabImage3_MouseLeave(sender As Object, e As EventArgs)
         TabPanel3.BackColor = SystemColors.AppWorkspace
 
     End Sub
@@ -422,10 +422,10 @@ Public Class FormZuro
         On Error Resume Next
         Dim response As HttpWebResponse = request.GetResponse()
         Dim responseStream As IO.Stream = response.GetResponseStream()
-        Dim x As Image = New Bitmap(Image.FromStream(responseStream))
+        Dim favicon As Image = New Bitmap(Image.FromStream(responseStream))
         response.Close()
-        If x IsNot Nothing Then
-            SiteIcon.Image = x
+        If favicon IsNot Nothing Then
+            SiteIcon.Image = favicon
         Else
             SiteIcon.Image = Nothing
         End If
@@ -434,13 +434,13 @@ Public Class FormZuro
 
         With shot
             If .CaptureWebpage(Browser2.Url.ToString) = WebsitesScreenshot.WebsitesScreenshot.Result.Captured Then
-                Dim imgpages As Bitmap = .GetImage()
+                .GetImage()
             End If
         End With
         On Error Resume Next
         shot.Dispose()
         TabLabel2.Text = Browser2.DocumentTitle
-        Me.Text = (Browser2.DocumentTitle & ": Zuro")
+        Me.Text = Browser2.DocumentTitle & ": Zuro"
     End Sub
 
     Private Sub Browser3_Navigating(sender As Object, e As WebBrowserNavigatingEventArgs) Handles Browser3.Navigating
@@ -452,10 +452,10 @@ Public Class FormZuro
         On Error Resume Next
         Dim response As HttpWebResponse = request.GetResponse()
         Dim responseStream As IO.Stream = response.GetResponseStream()
-        Dim x As Image = New Bitmap(Image.FromStream(responseStream))
+        Dim favicon As Image = New Bitmap(Image.FromStream(responseStream))
         response.Close()
-        If x IsNot Nothing Then
-            SiteIcon.Image = x
+        If favicon IsNot Nothing Then
+            SiteIcon.Image = favicon
         Else
             SiteIcon.Image = Nothing
         End If
@@ -464,13 +464,13 @@ Public Class FormZuro
 
         With shot
             If .CaptureWebpage(Browser3.Url.ToString) = WebsitesScreenshot.WebsitesScreenshot.Result.Captured Then
-                Dim imgpages As Bitmap = .GetImage()
+                .GetImage()
             End If
         End With
         On Error Resume Next
         shot.Dispose()
         TabLabel3.Text = Browser3.DocumentTitle
-        Me.Text = (Browser3.DocumentTitle & ": Zuro")
+        Me.Text = Browser3.DocumentTitle & ": Zuro"
     End Sub
 
     Private Sub Browser4_Navigating(sender As Object, e As WebBrowserNavigatingEventArgs) Handles Browser4.Navigating
@@ -482,10 +482,10 @@ Public Class FormZuro
         On Error Resume Next
         Dim response As HttpWebResponse = request.GetResponse()
         Dim responseStream As IO.Stream = response.GetResponseStream()
-        Dim x As Image = New Bitmap(Image.FromStream(responseStream))
+        Dim favicon As Image = New Bitmap(Image.FromStream(responseStream))
         response.Close()
-        If x IsNot Nothing Then
-            SiteIcon.Image = x
+        If favicon IsNot Nothing Then
+            SiteIcon.Image = favicon
         Else
             SiteIcon.Image = Nothing
         End If
@@ -494,13 +494,13 @@ Public Class FormZuro
 
         With shot
             If .CaptureWebpage(Browser4.Url.ToString) = WebsitesScreenshot.WebsitesScreenshot.Result.Captured Then
-                Dim imgpages As Bitmap = .GetImage()
+                .GetImage()
             End If
         End With
         On Error Resume Next
         shot.Dispose()
         TabLabel4.Text = Browser4.DocumentTitle
-        Me.Text = (Browser4.DocumentTitle & ": Zuro")
+        Me.Text = Browser4.DocumentTitle & ": Zuro"
     End Sub
 
     Private Sub Back_MouseHover(sender As Object, e As EventArgs) Handles Back.MouseHover
@@ -514,20 +514,20 @@ Public Class FormZuro
     ''' </summary>
     Private Sub Timer1_Tick_1(sender As Object, e As EventArgs) Handles Timer1.Tick
         If Browser1.Visible Then
-            StatusText.Text = (Browser1.StatusText.ToString)
+            StatusText.Text = Browser1.StatusText
         ElseIf Browser2.Visible Then
-            StatusText.Text = (Browser2.StatusText.ToString)
+            StatusText.Text = Browser2.StatusText
         ElseIf Browser3.Visible Then
-            StatusText.Text = (Browser3.StatusText.ToString)
+            StatusText.Text = Browser3.StatusText
         ElseIf Browser4.Visible Then
-            StatusText.Text = (Browser4.StatusText.ToString)
+            StatusText.Text = Browser4.StatusText
         End If
     End Sub
 
     ''' <summary>
-    ''' Panel2 is the first tab's header because it holds TabLabel1.
+    ''' TabPanel1 is the first tab's header because it holds TabLabel1.
     ''' </summary>
-    Private Sub Panel2_Click(sender As Object, e As EventArgs) Handles Panel2.Click
+    Private Sub TabPanel1_Click(sender As Object, e As EventArgs) Handles TabPanel1.Click
         Browser1.Visible = True
         Browser2.Visible = False
         Browser3.Visible = False
@@ -543,15 +543,15 @@ Public Class FormZuro
     ''' Hover darkens the header. After the first MouseLeave the header shows AppWorkspace instead
     ''' of the ActiveCaption color set in the designer.
     ''' </summary>
-    Private Sub Panel2_MouseHover(sender As Object, e As EventArgs) Handles Panel2.MouseHover
-        Panel2.BackColor = SystemColors.ControlDarkDark
+    Private Sub TabPanel1_MouseHover(sender As Object, e As EventArgs) Handles TabPanel1.MouseHover
+        TabPanel1.BackColor = SystemColors.ControlDarkDark
     End Sub
 
     ''' <summary>
     ''' Browser2 stays blank until something navigates it, so Url may be Nothing here and Resume
     ''' Next covers that.
     ''' </summary>
-    Private Sub Tab2Panel5_Click(sender As Object, e As EventArgs) Handles TabPanel2.Click
+    Private Sub TabPanel2_Click(sender As Object, e As EventArgs) Handles TabPanel2.Click
         Browser2.Visible = True
         Browser1.Visible = False
         Browser3.Visible = False
@@ -561,11 +561,11 @@ Public Class FormZuro
         TabLabel2.Text = Browser2.DocumentTitle
     End Sub
 
-    Private Sub Tab2Panel5_MouseHover(sender As Object, e As EventArgs) Handles TabPanel2.MouseHover
+    Private Sub TabPanel2_MouseHover(sender As Object, e As EventArgs) Handles TabPanel2.MouseHover
         TabPanel2.BackColor = SystemColors.ControlDarkDark
     End Sub
 
-    Private Sub Tab3Panel7_Click(sender As Object, e As EventArgs) Handles TabPanel3.Click
+    Private Sub TabPanel3_Click(sender As Object, e As EventArgs) Handles TabPanel3.Click
         Browser3.Visible = True
         Browser1.Visible = False
         Browser2.Visible = False
@@ -576,11 +576,11 @@ Public Class FormZuro
         TabLabel3.Text = Browser3.DocumentTitle
 
     End Sub
-    Private Sub Tab3Panel7_MouseHover1(sender As Object, e As EventArgs) Handles TabPanel3.MouseHover
+    Private Sub TabPanel3_MouseHover(sender As Object, e As EventArgs) Handles TabPanel3.MouseHover
         TabPanel3.BackColor = SystemColors.ControlDarkDark
     End Sub
 
-    Private Sub Tab4Panel9_Click(sender As Object, e As EventArgs) Handles TabPanel4.Click
+    Private Sub TabPanel4_Click(sender As Object, e As EventArgs) Handles TabPanel4.Click
         Browser4.Visible = True
         Browser1.Visible = False
         Browser2.Visible = False
@@ -591,23 +591,23 @@ Public Class FormZuro
         TabLabel4.Text = Browser4.DocumentTitle
     End Sub
 
-    Private Sub Tab4Panel9_MouseHover(sender As Object, e As EventArgs) Handles TabPanel4.MouseHover
+    Private Sub TabPanel4_MouseHover(sender As Object, e As EventArgs) Handles TabPanel4.MouseHover
         TabPanel4.BackColor = SystemColors.ControlDarkDark
     End Sub
 
-    Private Sub Panel2_MouseLeave(sender As Object, e As EventArgs) Handles Panel2.MouseLeave
-        Panel2.BackColor = SystemColors.AppWorkspace
+    Private Sub TabPanel1_MouseLeave(sender As Object, e As EventArgs) Handles TabPanel1.MouseLeave
+        TabPanel1.BackColor = SystemColors.AppWorkspace
     End Sub
 
-    Private Sub Tab2Panel5_MouseLeave(sender As Object, e As EventArgs) Handles TabPanel2.MouseLeave
+    Private Sub TabPanel2_MouseLeave(sender As Object, e As EventArgs) Handles TabPanel2.MouseLeave
         TabPanel2.BackColor = SystemColors.AppWorkspace
     End Sub
 
-    Private Sub Tab3Panel7_MouseLeave1(sender As Object, e As EventArgs) Handles TabPanel3.MouseLeave
+    Private Sub TabPanel3_MouseLeave(sender As Object, e As EventArgs) Handles TabPanel3.MouseLeave
         TabPanel3.BackColor = SystemColors.AppWorkspace
     End Sub
 
-    Private Sub Tab4Panel9_MouseLeave(sender As Object, e As EventArgs) Handles TabPanel4.MouseLeave
+    Private Sub TabPanel4_MouseLeave(sender As Object, e As EventArgs) Handles TabPanel4.MouseLeave
         TabPanel4.BackColor = SystemColors.AppWorkspace
     End Sub
 
@@ -640,7 +640,7 @@ Public Class FormZuro
         End If
     End Sub
 
-    Private Sub Panel2_Paint(sender As Object, e As PaintEventArgs) Handles Panel2.Paint
+    Private Sub TabPanel1_Paint(sender As Object, e As PaintEventArgs) Handles TabPanel1.Paint
 
     End Sub
 

@@ -27,7 +27,7 @@ Public Class FormZuroTests
     Public Sub TheFirstTabCanBeChosenBeforeItsPageHasLoaded()
         Forms.FormZuro.Show()
         Click(Forms.FormZuro.TabPanel2)
-        Click(Forms.FormZuro.Panel2)
+        Click(Forms.FormZuro.TabPanel1)
         Assert.True(Forms.FormZuro.Browser1.Visible)
     End Sub
 End Class
