@@ -14,7 +14,7 @@ Public Class Clock_2
     Public UseGradient As Boolean
     Dim gradBrush As LinearGradientBrush
 
-    Private Sub Form2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub Clock_2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         drag = True
         ' Stores the cursor's offset from the form's top-left corner in screen coordinates, so the
         ' form keeps the same grab point. With the cursor at 300,200 and the form at 250,180, the
@@ -23,7 +23,7 @@ Public Class Clock_2
         mousey = Windows.Forms.Cursor.Position.Y - Me.Top
     End Sub
 
-    Private Sub Form2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub Clock_2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If drag Then
             ' Uses screen coordinates from Cursor.Position rather than e.X and e.Y, because client
             ' coordinates shift as the form moves. Continuing the example, moving the cursor to
@@ -34,7 +34,7 @@ Public Class Clock_2
 
     End Sub
 
-    Private Sub Form2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub Clock_2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         drag = False
     End Sub
     Private Sub Clock_2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load

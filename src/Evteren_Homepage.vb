@@ -48,7 +48,7 @@ Public Class Evteren_Homepage
         Process.Start("http://www.blog.example/2011/07/evteren-windows-8-ui-widgets-in-windows.html")
     End Sub
 
-    Private Sub Form2_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseDown
+    Private Sub Evteren_Homepage_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseDown
         drag = True
         ' Stores the cursor's offset from the form's top-left corner. E.g. cursor (500,300) with
         ' form at (450,280) gives an offset of (50,20).
@@ -60,14 +60,14 @@ Public Class Evteren_Homepage
     ''' Keeps the offset fixed while dragging. With the offset (50,20), moving the cursor to
     ''' (600,400) puts the form at (550,380).
     ''' </summary>
-    Private Sub Form2_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseMove
+    Private Sub Evteren_Homepage_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseMove
         If drag Then
             Me.Top = Windows.Forms.Cursor.Position.Y - mousey
             Me.Left = Windows.Forms.Cursor.Position.X - mousex
         End If
     End Sub
 
-    Private Sub Form2_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseUp
+    Private Sub Evteren_Homepage_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseUp
         drag = False
     End Sub
 #End Region
@@ -153,18 +153,18 @@ Public Class Evteren_Homepage
     ''' These handlers use screen cursor coordinates, not e.X/e.Y, so a drag starting on the logo
     ''' moves the form exactly as it does from the form itself.
     ''' </summary>
-    Private Sub Form21_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PictureBox1.MouseDown
+    Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PictureBox1.MouseDown
         drag = True
         mousex = Windows.Forms.Cursor.Position.X - Me.Left
         mousey = Windows.Forms.Cursor.Position.Y - Me.Top
     End Sub
-    Private Sub Form21_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PictureBox1.MouseMove
+    Private Sub PictureBox1_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PictureBox1.MouseMove
         If drag Then
             Me.Top = Windows.Forms.Cursor.Position.Y - mousey
             Me.Left = Windows.Forms.Cursor.Position.X - mousex
         End If
     End Sub
-    Private Sub Form21_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PictureBox1.MouseUp
+    Private Sub PictureBox1_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles PictureBox1.MouseUp
         drag = False
     End Sub
     

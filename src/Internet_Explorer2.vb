@@ -23,7 +23,7 @@ Public Class Internet_Explorer2
         Process.Start("C:\Program Files\Internet Explorer\iexplore.exe")
     End Sub
 
-    Private Sub Form2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDown
+    Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDown
         drag = True
         ' Screen coordinates are used rather than e.X because the picture box moves with the
         ' window. Example: cursor at 500 with Left at 420 gives an offset of 80.
@@ -31,7 +31,7 @@ Public Class Internet_Explorer2
         mousey = Windows.Forms.Cursor.Position.Y - Me.Top
     End Sub
 
-    Private Sub Form2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
+    Private Sub PictureBox1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseMove
         ' The window moves only between a MouseDown and a MouseUp on the picture box. Continuing
         ' the example, moving the cursor to 600 sets Left to 520, so the grab point stays under
         ' the cursor.
@@ -41,7 +41,7 @@ Public Class Internet_Explorer2
         End If
     End Sub
 
-    Private Sub Form2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseUp
+    Private Sub PictureBox1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseUp
         drag = False
     End Sub
 

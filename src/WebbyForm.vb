@@ -62,7 +62,7 @@ Public Class WebbyForm
     ''' Only presses on the form's own surface start a drag. Presses on a link label go to that
     ''' label.
     ''' </summary>
-    Private Sub Form2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub WebbyForm_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         drag = True
         ' Example: with the cursor at (500, 300) and the form at (450, 280), the offset is (50,
         ' 20), so the grabbed point stays under the cursor while moving.
@@ -70,7 +70,7 @@ Public Class WebbyForm
         mousey = Windows.Forms.Cursor.Position.Y - Me.Top
     End Sub
 
-    Private Sub Form2_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub WebbyForm_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
 
         ' The form moves only between MouseDown and MouseUp. Otherwise a plain hover would move
         ' it.
@@ -80,7 +80,7 @@ Public Class WebbyForm
         End If
     End Sub
 
-    Private Sub Form2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub WebbyForm_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         drag = False
     End Sub
 
