@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class Custom_Widget_Options
 
-    Private Sub Button1w_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         ' The path is replaced only when the user confirms, so cancelling keeps the previous
         ' command.
@@ -14,7 +14,7 @@ Public Class Custom_Widget_Options
 
     End Sub
 
-    Private Sub Button2w_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
 
         ' CreateSubKey opens CW1 if it exists or creates it, so the writes below have a key to
         ' open. Software\Evteren must already exist, because OpenSubKey returns Nothing for a
@@ -56,76 +56,76 @@ Public Class Custom_Widget_Options
 
     End Sub
 
-    Private Sub PictureBox7_Click(sender As Object, e As EventArgs) Handles Silver.Click
+    Private Sub Silver_Click(sender As Object, e As EventArgs) Handles Silver.Click
         ' A theme is two names: CWGradient is the first colour and CWGradient2 is the second.
         ' Clicking a swatch saves it at once and changes nothing on screen.
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient", "Silver")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient2", "Dark Silver")
     End Sub
 
-    Private Sub PictureBox8_Click(sender As Object, e As EventArgs) Handles Pink.Click
+    Private Sub Pink_Click(sender As Object, e As EventArgs) Handles Pink.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient", "Pink")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient2", "Dark Pink")
     End Sub
 
-    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles Blue.Click
+    Private Sub Blue_Click(sender As Object, e As EventArgs) Handles Blue.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient", "Blue")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient2", "Blue")
     End Sub
 
-    Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles Violet.Click
+    Private Sub Violet_Click(sender As Object, e As EventArgs) Handles Violet.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient", "Purple")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient2", "Purple")
     End Sub
 
-    Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles Purple.Click
+    Private Sub Purple_Click(sender As Object, e As EventArgs) Handles Purple.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient", "Violet")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient2", "Dark Violet")
     End Sub
 
-    Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles Green.Click
+    Private Sub Green_Click(sender As Object, e As EventArgs) Handles Green.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient", "Green")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient2", "Green")
     End Sub
 
-    Private Sub PictureBox5_Click(sender As Object, e As EventArgs) Handles Red.Click
+    Private Sub Red_Click(sender As Object, e As EventArgs) Handles Red.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient", "Red")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient2", "Red")
     End Sub
 
-    Private Sub PictureBox6_Click(sender As Object, e As EventArgs) Handles Orange.Click
+    Private Sub Orange_Click(sender As Object, e As EventArgs) Handles Orange.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient", "Orange")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient2", "Dark Orange")
     End Sub
 
-    Private Sub PictureBox10_Click(sender As Object, e As EventArgs) Handles DarkRed.Click
+    Private Sub DarkRed_Click(sender As Object, e As EventArgs) Handles DarkRed.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient", "Red")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient2", "Indian Red")
     End Sub
 
-    Private Sub PictureBox9_Click(sender As Object, e As EventArgs) Handles LightPurple.Click
+    Private Sub LightPurple_Click(sender As Object, e As EventArgs) Handles LightPurple.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient", "Pale Violet Red")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient2", "Medium Violet Red")
     End Sub
 
-    Private Sub PictureBox11_Click(sender As Object, e As EventArgs) Handles LightGreen.Click
+    Private Sub LightGreen_Click(sender As Object, e As EventArgs) Handles LightGreen.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient", "Light Green")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient2", "Cadet Green")
     End Sub
 
-    Private Sub PictureBox12_Click(sender As Object, e As EventArgs) Handles LightAqua.Click
+    Private Sub LightAqua_Click(sender As Object, e As EventArgs) Handles LightAqua.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient", "Light Blue")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("CWGradient2", "Cadet Blue")
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Apply.Click
+    Private Sub Apply_Click(sender As Object, e As EventArgs) Handles Apply.Click
         ' Closing and showing Custom_Widget again reloads it, rather than updating the open
         ' window.
         Custom_Widget.Close()
         Custom_Widget.Show()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles OK.Click
+    Private Sub OK_Click(sender As Object, e As EventArgs) Handles OK.Click
         ' Gradient choices are already saved when clicked. Name, command and picture are saved
         ' only by Edit/Apply.
         Me.Close()

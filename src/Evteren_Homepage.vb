@@ -41,10 +41,9 @@ Public Class Evteren_Homepage
     End Sub
 
     ''' <summary>
-    ''' Despite the handler's name, this runs on a double-click and opens a web page in the default
-    ''' browser.
+    ''' Opens a web page in the default browser.
     ''' </summary>
-    Private Sub Evteren_Homepage_MouseClick(sender As Object, e As MouseEventArgs) Handles Me.MouseDoubleClick
+    Private Sub Evteren_Homepage_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles Me.MouseDoubleClick
         Process.Start("http://www.blog.example/2011/07/evteren-windows-8-ui-widgets-in-windows.html")
     End Sub
 

@@ -1,6 +1,6 @@
 Public Class Fullscreen_Options
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("BackColor", "", Microsoft.Win32.RegistryValueKind.String)
             My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Background", OpenFileDialog1.FileName, Microsoft.Win32.RegistryValueKind.String)

@@ -3,16 +3,16 @@
 ''' because OpenSubKey returns Nothing for a missing key.
 ''' </summary>
 Public Class IE_Options
-    Private Sub PictureBox142_Click(sender As Object, e As EventArgs) Handles White.Click
+    Private Sub White_Click(sender As Object, e As EventArgs) Handles White.Click
         ' The white icon is saved as "IEMetro".
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("IEIcon", "IEMetro", Microsoft.Win32.RegistryValueKind.String)
     End Sub
 
-    Private Sub PictureBox22_Click(sender As Object, e As EventArgs) Handles IE8.Click
+    Private Sub IE8_Click(sender As Object, e As EventArgs) Handles IE8.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("IEIcon", "IE8", Microsoft.Win32.RegistryValueKind.String)
     End Sub
 
-    Private Sub PictureBox32_Click(sender As Object, e As EventArgs) Handles IE9.Click
+    Private Sub IE9_Click(sender As Object, e As EventArgs) Handles IE9.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("IEIcon", "IE9", Microsoft.Win32.RegistryValueKind.String)
     End Sub
 

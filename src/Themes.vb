@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class Themes
 
-    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles Blue.Click
+    Private Sub Blue_Click(sender As Object, e As EventArgs) Handles Blue.Click
         ' HKCU\Software\Evteren must already exist. OpenSubKey returns Nothing for a missing key,
         ' and the chained call then throws. Gradient is written before Gradient2, so a failure
         ' between the two writes leaves a mismatched pair.
@@ -12,31 +12,31 @@ Public Class Themes
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient2", "Blue")
     End Sub
 
-    Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles Violet.Click
+    Private Sub Violet_Click(sender As Object, e As EventArgs) Handles Violet.Click
         ' The stored name follows the string written here, not the control's name. This swatch
         ' stores "Purple".
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient", "Purple")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient2", "Purple")
     End Sub
 
-    Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles Purple.Click
+    Private Sub Purple_Click(sender As Object, e As EventArgs) Handles Purple.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient", "Violet")
         ' Some swatches save two different names, for example "Violet" then "Dark Violet", giving
         ' a two-colour gradient. Others store the same name twice.
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient2", "Dark Violet")
     End Sub
 
-    Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles Green.Click
+    Private Sub Green_Click(sender As Object, e As EventArgs) Handles Green.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient", "Green")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient2", "Green")
     End Sub
 
-    Private Sub PictureBox5_Click(sender As Object, e As EventArgs) Handles Red.Click
+    Private Sub Red_Click(sender As Object, e As EventArgs) Handles Red.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient", "Red")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient2", "Red")
     End Sub
 
-    Private Sub PictureBox6_Click(sender As Object, e As EventArgs) Handles Orange.Click
+    Private Sub Orange_Click(sender As Object, e As EventArgs) Handles Orange.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient", "Orange")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient2", "Dark Orange")
     End Sub
@@ -49,12 +49,12 @@ Public Class Themes
         Me.Close()
     End Sub
 
-    Private Sub PictureBox7_Click(sender As Object, e As EventArgs) Handles Silver.Click
+    Private Sub Silver_Click(sender As Object, e As EventArgs) Handles Silver.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient", "Silver")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient2", "Dark Silver")
     End Sub
 
-    Private Sub PictureBox8_Click(sender As Object, e As EventArgs) Handles Pink.Click
+    Private Sub Pink_Click(sender As Object, e As EventArgs) Handles Pink.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient", "Pink")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient2", "Dark Pink")
     End Sub
@@ -155,23 +155,23 @@ Public Class Themes
         End If
     End Sub
 
-    Private Sub PictureBox10_Click(sender As Object, e As EventArgs) Handles DarkRed.Click
+    Private Sub DarkRed_Click(sender As Object, e As EventArgs) Handles DarkRed.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient", "Red")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient2", "Indian Red")
     End Sub
 
 
-    Private Sub PictureBox9_Click(sender As Object, e As EventArgs) Handles LightPurple.Click
+    Private Sub LightPurple_Click(sender As Object, e As EventArgs) Handles LightPurple.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient", "Pale Violet Red")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient2", "Medium Violet Red")
     End Sub
 
-    Private Sub PictureBox11_Click(sender As Object, e As EventArgs) Handles LightGreen.Click
+    Private Sub LightGreen_Click(sender As Object, e As EventArgs) Handles LightGreen.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient", "Light Green")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient2", "Cadet Green")
     End Sub
 
-    Private Sub PictureBox12_Click(sender As Object, e As EventArgs) Handles LightAqua.Click
+    Private Sub LightAqua_Click(sender As Object, e As EventArgs) Handles LightAqua.Click
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient", "Light Blue")
         My.Computer.Registry.CurrentUser.OpenSubKey("Software", True).OpenSubKey("Evteren", True).SetValue("Gradient2", "Cadet Blue")
     End Sub
