@@ -82,11 +82,11 @@ Public Class Custom_Widget
         End If
         Dim bmp As Bitmap
         Dim grx As Graphics
-        Dim rect As New Point(0, 0)
-        Dim rect2 As New Point(Me.Width, Me.Height)
+        Dim topLeft As New Point(0, 0)
+        Dim bottomRight As New Point(Me.Width, Me.Height)
         ' The brush runs diagonally from the top-left corner (Grad1) to the bottom-right corner
         ' (Grad2); on the 150 x 150 client size that is (0,0) to (150,150).
-        Dim GradientBrush As New LinearGradientBrush(rect, rect2, Grad1, Grad2)
+        Dim GradientBrush As New LinearGradientBrush(topLeft, bottomRight, Grad1, Grad2)
         bmp = New Bitmap(Me.Width, Me.Height)
         grx = Graphics.FromImage(bmp)
         grx.FillRectangle(GradientBrush, New Rectangle(0, 0, Me.Width, Me.Height))
@@ -102,9 +102,9 @@ Public Class Custom_Widget
         Grad2 = Color.DarkRed
         Dim bmp As Bitmap
         Dim grx As Graphics
-        Dim rect As New Point(0, 0)
-        Dim rect2 As New Point(Me.Width, Me.Height)
-        Dim GradientBrush As New LinearGradientBrush(rect, rect2, Grad1, Grad2)
+        Dim topLeft As New Point(0, 0)
+        Dim bottomRight As New Point(Me.Width, Me.Height)
+        Dim GradientBrush As New LinearGradientBrush(topLeft, bottomRight, Grad1, Grad2)
         bmp = New Bitmap(Me.Width, Me.Height)
         grx = Graphics.FromImage(bmp)
         grx.FillRectangle(GradientBrush, New Rectangle(0, 0, Me.Width, Me.Height))
