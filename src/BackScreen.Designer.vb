@@ -33,7 +33,7 @@ Partial Class BackScreen
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.ContextMenuStrip2 = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.RestartToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ShutdownjToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ShutdownToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ChangeAvatarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ContextMenuStrip1.SuspendLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -110,7 +110,7 @@ Partial Class BackScreen
         '
         Me.ContextMenuStrip2.AllowDrop = True
         Me.ContextMenuStrip2.BackColor = System.Drawing.Color.Green
-        Me.ContextMenuStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RestartToolStripMenuItem, Me.ShutdownjToolStripMenuItem, Me.ChangeAvatarToolStripMenuItem})
+        Me.ContextMenuStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RestartToolStripMenuItem, Me.ShutdownToolStripMenuItem, Me.ChangeAvatarToolStripMenuItem})
         Me.ContextMenuStrip2.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.HorizontalStackWithOverflow
         Me.ContextMenuStrip2.Margin = New System.Windows.Forms.Padding(5)
         Me.ContextMenuStrip2.Name = "ContextMenuStrip2"
@@ -126,15 +126,15 @@ Partial Class BackScreen
         Me.RestartToolStripMenuItem.Size = New System.Drawing.Size(225, 57)
         Me.RestartToolStripMenuItem.Text = "Restart"
         '
-        'ShutdownjToolStripMenuItem
+        'ShutdownToolStripMenuItem
         '
-        Me.ShutdownjToolStripMenuItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ShutdownjToolStripMenuItem.Font = New System.Drawing.Font("Segoe UI Light", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ShutdownjToolStripMenuItem.ForeColor = System.Drawing.SystemColors.ButtonHighlight
-        Me.ShutdownjToolStripMenuItem.Name = "ShutdownjToolStripMenuItem"
-        Me.ShutdownjToolStripMenuItem.Padding = New System.Windows.Forms.Padding(10, 10, 5, 15)
-        Me.ShutdownjToolStripMenuItem.Size = New System.Drawing.Size(225, 57)
-        Me.ShutdownjToolStripMenuItem.Text = "Shutdown"
+        Me.ShutdownToolStripMenuItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ShutdownToolStripMenuItem.Font = New System.Drawing.Font("Segoe UI Light", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ShutdownToolStripMenuItem.ForeColor = System.Drawing.SystemColors.ButtonHighlight
+        Me.ShutdownToolStripMenuItem.Name = "ShutdownToolStripMenuItem"
+        Me.ShutdownToolStripMenuItem.Padding = New System.Windows.Forms.Padding(10, 10, 5, 15)
+        Me.ShutdownToolStripMenuItem.Size = New System.Drawing.Size(225, 57)
+        Me.ShutdownToolStripMenuItem.Text = "Shutdown"
         '
         'ChangeAvatarToolStripMenuItem
         '
@@ -183,6 +183,6 @@ Partial Class BackScreen
     Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents RestartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ShutdownjToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShutdownToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ChangeAvatarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -71,7 +71,7 @@ Public Class BackScreen
         Process.Start("C:\Windows\System32\shutdown.exe", "/r /t 0")
     End Sub
 
-    Private Sub ShutdownjToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShutdownjToolStripMenuItem.Click
+    Private Sub ShutdownToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShutdownToolStripMenuItem.Click
         On Error Resume Next
         Process.Start("C:\Windows\System32\shutdown.exe", "/s /t 0")
     End Sub

@@ -18,7 +18,7 @@ Public Class rssFeed
             End If
         Catch ex As Exception
             objDataset = New DataSet
-            MessageBox.Show(ex.Message.ToString)
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -35,7 +35,7 @@ Public Class rssFeed
             objString = objDataset.Tables(2).Rows(row).Item(column)
             MessageBox.Show(objString, "Selected text", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString)
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
