@@ -525,7 +525,7 @@ Public Class FormZuro
     End Sub
 
     ''' <summary>
-    ''' TabPanel1 is the first tab's header because it holds TabLabel1.
+    ''' TabPanel1, which holds TabLabel1, is the first tab's header.
     ''' </summary>
     Private Sub TabPanel1_Click(sender As Object, e As EventArgs) Handles TabPanel1.Click
         Browser1.Visible = True
