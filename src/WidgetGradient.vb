@@ -36,7 +36,10 @@ Public Module WidgetGradient
         End Select
         Dim bmp As New Bitmap(widget.Width, widget.Height)
         Dim g As Graphics = Graphics.FromImage(bmp)
-        g.FillRectangle(New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(widget.Width, widget.Height), Grad1, Grad2), New Rectangle(0, 0, widget.Width, widget.Height))
+        Dim brush As New Drawing2D.LinearGradientBrush(New Point(0, 0), New Point(widget.Width, widget.Height), Grad1, Grad2)
+        g.FillRectangle(brush, New Rectangle(0, 0, widget.Width, widget.Height))
+        g.Dispose()
+        brush.Dispose()
         widget.BackgroundImage = bmp
         widget.BackgroundImageLayout = ImageLayout.Stretch
     End Sub
